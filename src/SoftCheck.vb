@@ -52,7 +52,7 @@ Public Class SoftCheck
             .Appendtext("AVG Anti-virus: ")
 
             .selectioncolor = Color.Black
-            .AppendText(avg & " processes running..." & vbCr)
+            .AppendText(avg & " processes running..." & vbLf)
         End With
 
         With RichTextBox1
@@ -62,7 +62,7 @@ Public Class SoftCheck
             .Appendtext("Iobit Advanced System Care: ")
 
             .selectioncolor = Color.Black
-            .AppendText("Not supported yet." & vbCr)
+            .AppendText("Not supported yet." & vbLf)
 
         End With
 
@@ -72,7 +72,7 @@ Public Class SoftCheck
             .Appendtext("Nod32 Anti-virus: ")
 
             .selectioncolor = Color.Black
-            .AppendText(nod & " processes running..." & vbCr)
+            .AppendText(nod & " processes running..." & vbLf)
 
         End With
 
@@ -82,7 +82,7 @@ Public Class SoftCheck
             .Appendtext("Webroot Spy Sweeper: ")
 
             .selectioncolor = Color.Black
-            .AppendText(spy & " processes running..." & vbCr)
+            .AppendText(spy & " processes running..." & vbLf)
 
         End With
 
@@ -93,7 +93,7 @@ Public Class SoftCheck
             .Appendtext("Nvidia Network Access Manager/Firewall: ")
 
             .selectioncolor = Color.Black
-            .AppendText("Not supported yet." & vbCr)
+            .AppendText("Not supported yet." & vbLf)
 
         End With
 
@@ -103,7 +103,7 @@ Public Class SoftCheck
             .Appendtext("nProtect GameGuard: ")
 
             .selectioncolor = Color.Black
-            .AppendText(protect & " processes running..." & vbCr)
+            .AppendText(protect & " processes running..." & vbLf)
 
         End With
 
@@ -113,7 +113,7 @@ Public Class SoftCheck
             .Appendtext("Windows Blinds: ")
 
             .selectioncolor = Color.Black
-            .AppendText(blind & " processes running..." & vbCr)
+            .AppendText(blind & " processes running..." & vbLf)
 
         End With
 
@@ -123,7 +123,7 @@ Public Class SoftCheck
             .Appendtext("CCleaner: ")
 
             .selectioncolor = Color.Black
-            .AppendText(ccleaner & " processes running..." & vbCr)
+            .AppendText(ccleaner & " processes running..." & vbLf)
 
         End With
 
