@@ -162,7 +162,7 @@ Public Class About
             ' A manual pick must be the csgo folder itself, the one holding pak01_dir.vpk, not the
             ' game's root folder.
             If My.Computer.FileSystem.FileExists(FBD.SelectedPath & "/pak01_dir.vpk") = True Then
-                Form1.csgopath = FBD.SelectedPath
+                Form1.csgopath = FBD.SelectedPath & "/"
                 TextBox2.Text = FBD.SelectedPath
             Else
                 TextBox2.Text = "Unable to locate csgo folder >"

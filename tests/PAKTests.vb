@@ -1,0 +1,54 @@
+Public Class PAKTests
+    Implements IDisposable
+    Private ReadOnly dir As String = Install()
+    Private f As Form1
+    Private ReadOnly page As PAK = OpenPage(Of PAK)(f, Function(x) x.Label4)
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        f.Close()
+    End Sub
+
+    Private Function Deleted(name As String) As String
+        Return " -- Deleted " & name & " --"
+    End Function
+
+    <Fact>
+    Public Sub LoadMarksThePresentFiles()
+        Dim paks = {"pak01_000.vpk", "pak01_001.vpk", "pak01_002.vpk"}
+        Assert.Equal(paks, page.CheckedListBox1.CheckedItems.Cast(Of String)())
+        Assert.Equal({"ClientRegistry.blob"}.Concat(paks), page.ComboBox1.Items.Cast(Of String)())
+    End Sub
+
+    <Fact>
+    Public Sub DeleteAllDeletesEachListedFileOnce()
+        Click(page.Label1)
+        Assert.Equal({" -- Deleting PAK files --", Deleted("pak01_000.vpk"), Deleted("pak01_001.vpk"), Deleted("pak01_002.vpk")}, page.RTT.Lines)
+        Assert.Equal({"pak01_dir.vpk"}, Directory.GetFiles(Csgo(dir)).Select(AddressOf Path.GetFileName))
+        Click(page.Label1)
+        Assert.Equal({" -- Deleting PAK files --"}, page.RTT.Lines)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteOneDeletesTheChosenFile()
+        Click(page.Label2)
+        Assert.Equal("", page.RTT.Text)
+
+        page.ComboBox1.SelectedItem = "ClientRegistry.blob"
+        Click(page.Label2)
+        Assert.False(File.Exists(Path.Combine(dir, "ClientRegistry.blob")))
+        Assert.EndsWith(Deleted("/ClientRegistry.blob"), page.RTT.Text)
+
+        page.ComboBox1.SelectedItem = "pak01_001.vpk"
+        Click(page.Label2)
+        Assert.False(File.Exists(Path.Combine(Csgo(dir), "pak01_001.vpk")))
+        Assert.True(File.Exists(Path.Combine(Csgo(dir), "pak01_002.vpk")))
+        Assert.EndsWith(Deleted("pak01_001.vpk"), page.RTT.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteCacheLeavesItEmpty()
+        Click(page.Label3)
+        Assert.Empty(Directory.GetFileSystemEntries(Path.Combine(Csgo(dir), "cache")))
+        Assert.EndsWith(" -- Deleted csgo/cache directory --", page.RTT.Text)
+    End Sub
+End Class
