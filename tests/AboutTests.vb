@@ -1,11 +1,8 @@
 Public Class AboutTests
-    Implements IDisposable
-    Private ReadOnly dir As String = Install()
-    Private f As Form1
-    Private ReadOnly page As About = OpenPage(Of About)(f, Function(x) x.Label1)
+    Inherits PageTest(Of About)
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        f.Close()
+    Public Sub New()
+        MyBase.New(Function(x) x.Label1)
     End Sub
 
     <Fact>

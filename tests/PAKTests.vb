@@ -1,11 +1,8 @@
 Public Class PAKTests
-    Implements IDisposable
-    Private ReadOnly dir As String = Install()
-    Private f As Form1
-    Private ReadOnly page As PAK = OpenPage(Of PAK)(f, Function(x) x.Label4)
+    Inherits PageTest(Of PAK)
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        f.Close()
+    Public Sub New()
+        MyBase.New(Function(x) x.Label4)
     End Sub
 
     Private Function Deleted(name As String) As String

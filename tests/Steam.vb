@@ -37,3 +37,19 @@ Module Steam
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 End Module
+
+''' <summary>Opens one of Form1's pages over a fresh copy of the stand-in for each test.</summary>
+Public MustInherit Class PageTest(Of T As Control)
+    Implements IDisposable
+    Protected ReadOnly dir As String = Install()
+    Protected f As Form1
+    Protected ReadOnly page As T
+
+    Protected Sub New(button As Func(Of Form1, Label))
+        page = OpenPage(Of T)(f, button)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        f.Close()
+    End Sub
+End Class
