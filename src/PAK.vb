@@ -55,28 +55,36 @@ Public Class PAK
     Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
         ' With no selection, SelectedItem is Nothing, which VB treats as equal to "", so nothing
         ' happens.
-        If Not ComboBox1.SelectedItem = "" Then
-            If ComboBox1.SelectedItem = "ClientRegistry.blob" Then
-                If My.Computer.FileSystem.FileExists(Form1.steampath & "/" & ComboBox1.SelectedItem) Then
-                    My.Computer.FileSystem.DeleteFile(Form1.steampath & "/" & ComboBox1.SelectedItem)
-                    RTT.Text += vbCrLf & " -- Deleted /" & ComboBox1.SelectedItem & " --"
+        Try
+            If Not ComboBox1.SelectedItem = "" Then
+                If ComboBox1.SelectedItem = "ClientRegistry.blob" Then
+                    If My.Computer.FileSystem.FileExists(Form1.steampath & "/" & ComboBox1.SelectedItem) Then
+                        My.Computer.FileSystem.DeleteFile(Form1.steampath & "/" & ComboBox1.SelectedItem)
+                        RTT.Text += vbCrLf & " -- Deleted /" & ComboBox1.SelectedItem & " --"
 
-                End If
-            Else
-                If My.Computer.FileSystem.FileExists(Form1.csgopath & ComboBox1.SelectedItem) Then
-                    My.Computer.FileSystem.DeleteFile(Form1.csgopath & ComboBox1.SelectedItem)
-                    RTT.Text += vbCrLf & " -- Deleted " & ComboBox1.SelectedItem & " --"
+                    End If
+                Else
+                    If My.Computer.FileSystem.FileExists(Form1.csgopath & ComboBox1.SelectedItem) Then
+                        My.Computer.FileSystem.DeleteFile(Form1.csgopath & ComboBox1.SelectedItem)
+                        RTT.Text += vbCrLf & " -- Deleted " & ComboBox1.SelectedItem & " --"
+                    End If
                 End If
             End If
-        End If
+        Catch ex As Exception
+            MsgBox("There was an error : " & ex.ToString)
+        End Try
     End Sub
 
     Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
-        If My.Computer.FileSystem.DirectoryExists(Form1.csgopath & "/cache") Then
-            My.Computer.FileSystem.DeleteDirectory(Form1.csgopath & "/cache", FileIO.UIOption.AllDialogs, FileIO.RecycleOption.SendToRecycleBin)
-            RTT.Text += vbCrLf & " -- Deleted csgo/cache directory --"
-            ' Recreates the folder empty so the path still exists afterwards.
-            MkDir(Form1.csgopath & "/cache")
-        End If
+        Try
+            If My.Computer.FileSystem.DirectoryExists(Form1.csgopath & "/cache") Then
+                My.Computer.FileSystem.DeleteDirectory(Form1.csgopath & "/cache", FileIO.UIOption.AllDialogs, FileIO.RecycleOption.SendToRecycleBin)
+                RTT.Text += vbCrLf & " -- Deleted csgo/cache directory --"
+                ' Recreates the folder empty so the path still exists afterwards.
+                MkDir(Form1.csgopath & "/cache")
+            End If
+        Catch ex As Exception
+            MsgBox("There was an error : " & ex.ToString)
+        End Try
     End Sub
 End Class

@@ -30,14 +30,7 @@ Public Class AboutTests
     ''' <summary>Picks a folder in the modal dialog that the button opens.</summary>
     Private Sub SetCustom(button As Label, folder As String)
         page.FBD.SelectedPath = folder
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               t.Stop()
-                               Application.OpenForms.Cast(Of Form).Last().Close()
-                           End Sub
-        t.Start()
-        Click(button)
-        Assert.False(t.Enabled)
+        ClickClosingDialog(button)
     End Sub
 
     <Fact>

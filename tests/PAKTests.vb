@@ -9,6 +9,25 @@ Public Class PAKTests
         Return " -- Deleted " & name & " --"
     End Function
 
+    ''' <summary>
+    ''' Clicks a delete button while a file can't be removed, as one the running game holds: the
+    ''' error is shown and the file stays.
+    ''' </summary>
+    Private Sub ClickWhileLocked(button As Label, file As String)
+        Dim attr = Sub(flag As String)
+                       Dim p = Process.Start("chattr", flag & " """ & file & """")
+                       p.WaitForExit()
+                       Assert.Equal(0, p.ExitCode)
+                   End Sub
+        attr("+i")
+        Try
+            ClickClosingDialog(button)
+        Finally
+            attr("-i")
+        End Try
+        Assert.True(IO.File.Exists(file))
+    End Sub
+
     <Fact>
     Public Sub LoadMarksThePresentFiles()
         Dim paks = {"pak01_000.vpk", "pak01_001.vpk", "pak01_002.vpk"}
@@ -35,6 +54,9 @@ Public Class PAKTests
         Assert.False(File.Exists(Path.Combine(dir, "ClientRegistry.blob")))
         Assert.EndsWith(Deleted("/ClientRegistry.blob"), page.RTT.Text)
 
+        page.ComboBox1.SelectedItem = "pak01_002.vpk"
+        ClickWhileLocked(page.Label2, Path.Combine(Csgo(dir), "pak01_002.vpk"))
+
         page.ComboBox1.SelectedItem = "pak01_001.vpk"
         Click(page.Label2)
         Assert.False(File.Exists(Path.Combine(Csgo(dir), "pak01_001.vpk")))
@@ -44,6 +66,8 @@ Public Class PAKTests
 
     <Fact>
     Public Sub DeleteCacheLeavesItEmpty()
+        ClickWhileLocked(page.Label3, Path.Combine(Csgo(dir), "cache", "cache.dat"))
+        Assert.Equal("", page.RTT.Text)
         Click(page.Label3)
         Assert.Empty(Directory.GetFileSystemEntries(Path.Combine(Csgo(dir), "cache")))
         Assert.EndsWith(" -- Deleted csgo/cache directory --", page.RTT.Text)

@@ -36,6 +36,18 @@ Module Steam
     Sub Click(c As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
+
+    ''' <summary>Clicks a control whose handler opens a modal window, and closes that window.</summary>
+    Sub ClickClosingDialog(c As Control)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               t.Stop()
+                               Application.OpenForms.Cast(Of Form).Last().Close()
+                           End Sub
+        t.Start()
+        Click(c)
+        Assert.False(t.Enabled)
+    End Sub
 End Module
 
 ''' <summary>Opens one of Form1's pages over a fresh copy of the stand-in for each test.</summary>
