@@ -20,6 +20,7 @@ Partial Public Class Form1
             Try
                 Dim pag2 As String = "#009BE8"
                 Me.BackColor = System.Drawing.ColorTranslator.FromHtml(pag2)
+                If loada.Controls.Count > 0 Then loada.Controls(0).Dispose()
                 loada.Controls.Clear()
                 Dim pag = New Fixer
                 pag.Dock = DockStyle.Fill
@@ -38,6 +39,7 @@ Partial Public Class Form1
         If loda = 1 Then
             Try
                 RandomColor()
+                If loada.Controls.Count > 0 Then loada.Controls(0).Dispose()
                 loada.Controls.Clear()
                 Dim pag = New About
                 pag.Dock = DockStyle.Fill
@@ -53,6 +55,7 @@ Partial Public Class Form1
             Try
                 Dim pag3 As String = "#FF7700"
                 Me.BackColor = System.Drawing.ColorTranslator.FromHtml(pag3)
+                If loada.Controls.Count > 0 Then loada.Controls(0).Dispose()
                 loada.Controls.Clear()
                 Dim pag0 = New SoftCheck
                 pag0.Dock = DockStyle.Fill
@@ -125,6 +128,7 @@ Partial Public Class Form1
             Try
                 Dim pag4 As String = "#FC9BF9"
                 Me.BackColor = System.Drawing.ColorTranslator.FromHtml(pag4)
+                If loada.Controls.Count > 0 Then loada.Controls(0).Dispose()
                 loada.Controls.Clear()
                 Dim pag5 = New PAK
                 pag5.Dock = DockStyle.Fill
