@@ -46,12 +46,13 @@ Public Class SoftCheck
         ' appends, so the appended text takes that formatting.
         With RichTextBox1
             .selectioncolor = Color.Blue
-            ' Xor flips Bold relative to the current selection font instead of setting it, so
-            ' whether a label is bold depends on the font left at the end by the previous entry.
+            ' Xor flips Bold on for the label and off again for the count, so each entry leaves
+            ' the font as it found it.
             .selectionFont = New Font(.selectionFont, .selectionFont.Style Xor FontStyle.Bold)
             .Appendtext("AVG Anti-virus: ")
 
             .selectioncolor = Color.Black
+            .selectionFont = New Font(.selectionFont, .selectionFont.Style Xor FontStyle.Bold)
             .AppendText(avg & " processes running..." & vbLf)
         End With
 
@@ -62,6 +63,7 @@ Public Class SoftCheck
             .Appendtext("Iobit Advanced System Care: ")
 
             .selectioncolor = Color.Black
+            .selectionFont = New Font(.selectionFont, .selectionFont.Style Xor FontStyle.Bold)
             .AppendText("Not supported yet." & vbLf)
 
         End With
@@ -72,6 +74,7 @@ Public Class SoftCheck
             .Appendtext("Nod32 Anti-virus: ")
 
             .selectioncolor = Color.Black
+            .selectionFont = New Font(.selectionFont, .selectionFont.Style Xor FontStyle.Bold)
             .AppendText(nod & " processes running..." & vbLf)
 
         End With
@@ -82,6 +85,7 @@ Public Class SoftCheck
             .Appendtext("Webroot Spy Sweeper: ")
 
             .selectioncolor = Color.Black
+            .selectionFont = New Font(.selectionFont, .selectionFont.Style Xor FontStyle.Bold)
             .AppendText(spy & " processes running..." & vbLf)
 
         End With
@@ -93,6 +97,7 @@ Public Class SoftCheck
             .Appendtext("Nvidia Network Access Manager/Firewall: ")
 
             .selectioncolor = Color.Black
+            .selectionFont = New Font(.selectionFont, .selectionFont.Style Xor FontStyle.Bold)
             .AppendText("Not supported yet." & vbLf)
 
         End With
@@ -103,6 +108,7 @@ Public Class SoftCheck
             .Appendtext("nProtect GameGuard: ")
 
             .selectioncolor = Color.Black
+            .selectionFont = New Font(.selectionFont, .selectionFont.Style Xor FontStyle.Bold)
             .AppendText(protect & " processes running..." & vbLf)
 
         End With
@@ -113,6 +119,7 @@ Public Class SoftCheck
             .Appendtext("Windows Blinds: ")
 
             .selectioncolor = Color.Black
+            .selectionFont = New Font(.selectionFont, .selectionFont.Style Xor FontStyle.Bold)
             .AppendText(blind & " processes running..." & vbLf)
 
         End With
@@ -123,6 +130,7 @@ Public Class SoftCheck
             .Appendtext("CCleaner: ")
 
             .selectioncolor = Color.Black
+            .selectionFont = New Font(.selectionFont, .selectionFont.Style Xor FontStyle.Bold)
             .AppendText(ccleaner & " processes running..." & vbLf)
 
         End With
