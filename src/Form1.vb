@@ -57,9 +57,9 @@ Partial Public Class Form1
                 Me.BackColor = System.Drawing.ColorTranslator.FromHtml(pag3)
                 If loada.Controls.Count > 0 Then loada.Controls(0).Dispose()
                 loada.Controls.Clear()
-                Dim pag0 = New SoftCheck
-                pag0.Dock = DockStyle.Fill
-                loada.Controls.Add(pag0)
+                Dim pag = New SoftCheck
+                pag.Dock = DockStyle.Fill
+                loada.Controls.Add(pag)
             Catch ex As Exception
                 MsgBox("There was an error : " & ex.ToString)
             End Try
@@ -130,9 +130,9 @@ Partial Public Class Form1
                 Me.BackColor = System.Drawing.ColorTranslator.FromHtml(pag4)
                 If loada.Controls.Count > 0 Then loada.Controls(0).Dispose()
                 loada.Controls.Clear()
-                Dim pag5 = New PAK
-                pag5.Dock = DockStyle.Fill
-                loada.Controls.Add(pag5)
+                Dim pag = New PAK
+                pag.Dock = DockStyle.Fill
+                loada.Controls.Add(pag)
             Catch ex As Exception
                 MsgBox("There was an error : " & ex.ToString)
             End Try
