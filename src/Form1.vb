@@ -18,8 +18,7 @@ Partial Public Class Form1
         ' nothing.
         If loda = 1 Then
             Try
-                Dim pag2 As String = "#009BE8"
-                Me.BackColor = System.Drawing.ColorTranslator.FromHtml(pag2)
+                Me.BackColor = System.Drawing.ColorTranslator.FromHtml("#009BE8")
                 If loada.Controls.Count > 0 Then loada.Controls(0).Dispose()
                 loada.Controls.Clear()
                 Dim pag = New Fixer
@@ -53,8 +52,7 @@ Partial Public Class Form1
     Private Sub Label3_Click(sender As Object, e As EventArgs) Handles Label3.Click
         If loda = 1 Then
             Try
-                Dim pag3 As String = "#FF7700"
-                Me.BackColor = System.Drawing.ColorTranslator.FromHtml(pag3)
+                Me.BackColor = System.Drawing.ColorTranslator.FromHtml("#FF7700")
                 If loada.Controls.Count > 0 Then loada.Controls(0).Dispose()
                 loada.Controls.Clear()
                 Dim pag = New SoftCheck
@@ -116,8 +114,7 @@ Partial Public Class Form1
         Label3.BackgroundImage = My.Resources.white_50
         Label4.BackgroundImage = My.Resources.white_50
         Try
-            Dim pag As String = "#009BE8"
-            Me.BackColor = System.Drawing.ColorTranslator.FromHtml(pag)
+            Me.BackColor = System.Drawing.ColorTranslator.FromHtml("#009BE8")
         Catch ex As Exception
             MsgBox("There was an error : " & ex.ToString)
         End Try
@@ -126,8 +123,7 @@ Partial Public Class Form1
     Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click
         If loda = 1 Then
             Try
-                Dim pag4 As String = "#FC9BF9"
-                Me.BackColor = System.Drawing.ColorTranslator.FromHtml(pag4)
+                Me.BackColor = System.Drawing.ColorTranslator.FromHtml("#FC9BF9")
                 If loada.Controls.Count > 0 Then loada.Controls(0).Dispose()
                 loada.Controls.Clear()
                 Dim pag = New PAK
