@@ -9,7 +9,7 @@ Public Class About
     ''' its hint text. Label1's Tag of 5 matches no branch, so only its background changes.
     ''' </summary>
     Private Sub Label1_MouseEnter(sender As Object, e As EventArgs) Handles Label1.MouseEnter, Label7.MouseEnter, Label8.MouseEnter, Label2.MouseEnter, Label3.MouseEnter, Label16.MouseEnter
-        sender.backcolor() = Color.White
+        sender.backcolor = Color.White
 
         If sender.tag = 1 Then
             Label2.Text = "(click to open link)"
@@ -32,7 +32,7 @@ Public Class About
     ''' These texts must match the designer Text values, or hovering would leave a label changed.
     ''' </summary>
     Private Sub Label1_MouseLeave(sender As Object, e As EventArgs) Handles Label1.MouseLeave, Label7.MouseLeave, Label8.MouseLeave, Label2.MouseLeave, Label3.MouseLeave, Label16.MouseLeave
-        sender.backcolor() = Color.Transparent
+        sender.backcolor = Color.Transparent
 
         If sender.tag = 1 Then
             Label2.Text = "Made by ValviTro"
